@@ -17,6 +17,16 @@ Public Class MainFormTests
         MyBase.Dispose()
     End Sub
 
+    ' The arrow button that the stand-in shows for a header's button spec, as a user clicks it.
+    Private Shared Sub ClickArrow(ByVal header As KryptonHeader)
+        header.Controls.OfType(Of Button)().Single().PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Sub AssertNearNow(ByVal time As String)
+        Assert.InRange((DateTime.Parse(time) - Now).Duration.TotalSeconds, 0, 2)
+    End Sub
+
     <Fact>
     Public Sub StartNamesTheDefaultAndTheEightCodePages()
         Dim encoding As New ClsEncoding
@@ -27,5 +37,51 @@ Public Class MainFormTests
         Assert.Equal(defaultName, Form.mnuEncDefault.Text)
         Assert.Equal({1200, 1201, 1252, 12000, 12001, 20127, 65000, 65001}.Select(Function(page) encoding.GetEncodingDisplayName(page)),
                      {Form.mnuEnc1, Form.mnuEnc2, Form.mnuEnc3, Form.mnuEnc4, Form.mnuEnc5, Form.mnuEnc6, Form.mnuEnc7, Form.mnuEnc8}.Select(Function(item) item.Text))
+    End Sub
+
+    <Fact>
+    Public Sub ClockArrowCollapsesToTheTimeAndExpandsToTheDate()
+        Dim header As KryptonHeader = Form.HeaderClock.Controls.OfType(Of KryptonHeader)().Single()
+
+        ClickArrow(header)
+        Assert.True(Form.HeaderClock.Collapsed)
+        AssertNearNow(Form.HeaderClock.ValuesPrimary.Heading)
+
+        ClickArrow(header)
+        Assert.False(Form.HeaderClock.Collapsed)
+        Assert.Equal(Now.ToLongDateString, Form.HeaderClock.ValuesPrimary.Heading)
+        AssertNearNow(Form.DigitalClock.DigitText)
+    End Sub
+
+    <Fact>
+    Public Sub NavigationArrowCollapsesThePanelAndBringsItBack()
+        Dim hidden As Control() = {Form.NavBorder1, Form.NavBorder2, Form.NavBorder3, Form.BtnOptions, Form.BtnCharacter, Form.HeaderClock}
+
+        ClickArrow(Form.NavHeader)
+        Assert.Equal(VisualOrientation.Left, Form.NavHeader.Orientation)
+        Assert.Equal(30, Form.splMain.SplitterDistance)
+        Assert.Same(Form.NavHeader, Form.GrbNavigation.Panel.GetChildAtPoint(New Point(10, 200), GetChildAtPointSkip.Invisible))
+        Assert.All(hidden, Sub(control) Assert.False(control.Visible))
+        Assert.Equal("Please expand this panel to view the Options.", Form.NavHeader.Values.Description)
+        Assert.Equal(PaletteButtonSpecStyle.ArrowRight, Form.BtnSpecNavCollapse.Type)
+
+        ClickArrow(Form.NavHeader)
+        Assert.Equal(VisualOrientation.Top, Form.NavHeader.Orientation)
+        Assert.Equal(200, Form.splMain.SplitterDistance)
+        Assert.All(hidden, Sub(control) Assert.True(control.Visible))
+        Assert.Equal("", Form.NavHeader.Values.Description)
+        Assert.Equal(PaletteButtonSpecStyle.ArrowLeft, Form.BtnSpecNavCollapse.Type)
+    End Sub
+
+    <Fact>
+    Public Sub NavigationButtonsCheckOneAndNameTheHeader()
+        Form.BtnCharacter.PerformClick()
+        Assert.Equal("Character", Form.NavHeader.Values.Heading)
+        Assert.True(Form.BtnCharacter.Checked)
+        Assert.False(Form.BtnOptions.Checked)
+
+        Form.BtnOptions.PerformClick()
+        Assert.Equal("Options", Form.NavHeader.Values.Heading)
+        Assert.False(Form.BtnCharacter.Checked)
     End Sub
 End Class

@@ -68,6 +68,7 @@ Public Class MainForm
             ' Hide the Option Buttons.
             BtnOptions.Visible = False
             BtnCharacter.Visible = False
+            pnlVoiceOptions.Visible = False
 
             ' Hide the Header Group (The Digital Clock is stored in the Header Group)
             HeaderClock.Visible = False
@@ -99,6 +100,7 @@ Public Class MainForm
             ' Show the Option Buttons.
             BtnOptions.Visible = True
             BtnCharacter.Visible = True
+            pnlVoiceOptions.Visible = True
 
             ' Show the Header Group (The Digital Clock is stored in the Header Group)
             HeaderClock.Visible = True
