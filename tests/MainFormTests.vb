@@ -8,6 +8,9 @@ Public Class MainFormTests
 
     Public Sub New()
         RemoveSavedCodePage()
+    End Sub
+
+    Private Sub Open()
         Form.Show()
         Application.DoEvents()
     End Sub
@@ -29,6 +32,7 @@ Public Class MainFormTests
 
     <Fact>
     Public Sub StartNamesTheDefaultAndTheEightCodePages()
+        Open()
         Dim encoding As New ClsEncoding
         Dim defaultName As String = "Default - " & System.Text.Encoding.GetEncoding(0).EncodingName
 
@@ -40,7 +44,23 @@ Public Class MainFormTests
     End Sub
 
     <Fact>
+    Public Sub ClockTimerShowsTheTimeAndTheLongDate()
+        Open()
+        Form.DigitalClock.DigitText = ""
+        Form.HeaderClock.ValuesPrimary.Heading = ""
+        Dim deadline As Date = Now.AddSeconds(3)
+        While Form.DigitalClock.DigitText = "" AndAlso Now < deadline
+            Application.DoEvents()
+            Threading.Thread.Sleep(50)
+        End While
+
+        AssertNearNow(Form.DigitalClock.DigitText)
+        Assert.Equal(Now.ToLongDateString, Form.HeaderClock.ValuesPrimary.Heading)
+    End Sub
+
+    <Fact>
     Public Sub ClockArrowCollapsesToTheTimeAndExpandsToTheDate()
+        Open()
         Dim header As KryptonHeader = Form.HeaderClock.Controls.OfType(Of KryptonHeader)().Single()
 
         ClickArrow(header)
@@ -55,6 +75,7 @@ Public Class MainFormTests
 
     <Fact>
     Public Sub NavigationArrowCollapsesThePanelAndBringsItBack()
+        Open()
         Dim hidden As Control() = {Form.NavBorder1, Form.NavBorder2, Form.NavBorder3, Form.BtnOptions, Form.BtnCharacter, Form.HeaderClock}
 
         ClickArrow(Form.NavHeader)
@@ -75,6 +96,7 @@ Public Class MainFormTests
 
     <Fact>
     Public Sub NavigationButtonsCheckOneAndNameTheHeader()
+        Open()
         Form.BtnCharacter.PerformClick()
         Assert.Equal("Character", Form.NavHeader.Values.Heading)
         Assert.True(Form.BtnCharacter.Checked)
@@ -83,5 +105,29 @@ Public Class MainFormTests
         Form.BtnOptions.PerformClick()
         Assert.Equal("Options", Form.NavHeader.Values.Heading)
         Assert.False(Form.BtnCharacter.Checked)
+    End Sub
+
+    <Fact>
+    Public Sub AlternateCaseChangesTheSelectionAlone()
+        Open()
+        Form.rtfMain.Text = "make this text alternate"
+        Form.rtfMain.Select(5, 9)
+
+        Form.mnuAlternateCase.PerformClick()
+
+        Assert.Equal("make tHiS tExT alternate", Form.rtfMain.Text)
+    End Sub
+
+    <Fact>
+    Public Sub DefaultEncodingSavesZeroAndNamesTheDefault()
+        Dim encoding As New ClsEncoding
+        encoding.EncoderCodePage = "1252"
+        Open()
+        Assert.Equal(encoding.GetEncodingDisplayName(1252), Form.BtnStatusEncoding.Text)
+
+        Form.mnuEncDefault.PerformClick()
+
+        Assert.Equal(0, encoding.EncoderCodePage)
+        Assert.Equal("Default - " & System.Text.Encoding.GetEncoding(0).EncodingName, Form.BtnStatusEncoding.Text)
     End Sub
 End Class
