@@ -62,13 +62,17 @@ Public Class MainFormTests
     Public Sub ClockArrowCollapsesToTheTimeAndExpandsToTheDate()
         Open()
         Dim header As KryptonHeader = Form.HeaderClock.Controls.OfType(Of KryptonHeader)().Single()
+        Dim expandedHeight As Integer = Form.HeaderClock.Height
 
         ClickArrow(header)
         Assert.True(Form.HeaderClock.Collapsed)
+        Assert.False(Form.DigitalClock.Visible)
+        Assert.InRange(Form.HeaderClock.Height, 1, expandedHeight - 1)
         AssertNearNow(Form.HeaderClock.ValuesPrimary.Heading)
 
         ClickArrow(header)
         Assert.False(Form.HeaderClock.Collapsed)
+        Assert.Equal(expandedHeight, Form.HeaderClock.Height)
         Assert.Equal(Now.ToLongDateString, Form.HeaderClock.ValuesPrimary.Heading)
         AssertNearNow(Form.DigitalClock.DigitText)
     End Sub

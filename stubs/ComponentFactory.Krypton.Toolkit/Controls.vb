@@ -54,15 +54,22 @@ End Class
 ''' A group whose content goes into Panel.
 ''' </summary>
 Public Class KryptonGroup
-    Inherits KryptonPanel
+    Inherits Control
+    Implements ISupportInitialize
 
     Public Sub New()
         Controls.Add(Panel)
     End Sub
 
     Public ReadOnly Property Panel As New KryptonPanel With {.Dock = DockStyle.Fill}
-    Public Shadows ReadOnly Property StateCommon As New PaletteTriple
+    Public ReadOnly Property StateCommon As New PaletteTriple
     Public Property GroupBackStyle As PaletteBackStyle
+
+    Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+    End Sub
+
+    Public Sub EndInit() Implements ISupportInitialize.EndInit
+    End Sub
 End Class
 
 ''' <summary>
