@@ -37,6 +37,7 @@ Public Class MainFormTests
         Dim defaultName As String = "Default - " & System.Text.Encoding.GetEncoding(0).EncodingName
 
         Assert.Equal("Concrete Voice", Form.Text)
+        AssertNearNow(Form.DigitalClock.DigitText)
         Assert.Equal(defaultName, Form.BtnStatusEncoding.Text)
         Assert.Equal(defaultName, Form.mnuEncDefault.Text)
         Assert.Equal({1200, 1201, 1252, 12000, 12001, 20127, 65000, 65001}.Select(Function(page) encoding.GetEncodingDisplayName(page)),
