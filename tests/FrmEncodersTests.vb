@@ -7,10 +7,6 @@ Public Class FrmEncodersTests
     Private ReadOnly Dialog As New FrmEncoders
     Private ReadOnly Encoding As New ClsEncoding
 
-    Public Sub New()
-        RemoveSavedCodePage()
-    End Sub
-
     Public Overrides Sub Dispose()
         Dialog.Dispose()
         MyBase.Dispose()

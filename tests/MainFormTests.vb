@@ -6,10 +6,6 @@ Public Class MainFormTests
 
     Private ReadOnly Form As New MainForm
 
-    Public Sub New()
-        RemoveSavedCodePage()
-    End Sub
-
     Private Sub Open()
         Form.Show()
         Application.DoEvents()

@@ -27,7 +27,6 @@ Public Class RulesTests
     <Fact>
     Public Sub EncoderCodePageIsNothingUntilSavedThenReadsBack()
         Dim encoding As New ClsEncoding
-        RemoveSavedCodePage()
         Assert.Null(encoding.EncoderCodePage)
 
         encoding.EncoderCodePage = "1252"
