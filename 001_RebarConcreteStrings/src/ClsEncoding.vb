@@ -13,6 +13,7 @@ Public Class ClsEncoding
 
             If ret IsNot Nothing Then
                 EncoderCodePage = ret.GetValue("EncCodePage")
+                ret.Close()
             End If
 
             ret = Nothing
@@ -21,6 +22,7 @@ Public Class ClsEncoding
             Dim ret As RegistryKey = Registry.LocalMachine.CreateSubKey("Software\SolroTia\Framework\Voice")
 
             ret.SetValue("EncCodePage", value)
+            ret.Close()
 
             ret = Nothing
         End Set

@@ -58,6 +58,7 @@ Done:
 
     Private Sub BtnGo_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnGo.Click
         SelectEncoder()
+        If lvEncoders.SelectedItems.Count = 0 Then Exit Sub
         DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
     End Sub
