@@ -207,6 +207,7 @@ Public Class MainForm
 
 
         End If
+        encoderForm.Dispose()
 
         ' Refresh the Status Encoding Values.
         RefreshStatusBar()
