@@ -36,7 +36,6 @@ Public Class FrmEncoders
 
         lvItem = New ListViewItem(item)
 
-IsCurrent:
         ' The saved value is the row's code-page text and is compared by value after conversion;
         ' an unsaved setting (Nothing) matches row 0.
         If EncodingClass.EncoderCodePage = codePage Then
@@ -50,7 +49,6 @@ IsCurrent:
                 lvItem.ForeColor = Color.Blue
                 GoTo Done
         End Select
-ResetColor:
         lvItem.ForeColor = Color.Black
 Done:
         lvEncoders.Items.Add(lvItem)
@@ -63,7 +61,7 @@ Done:
         Me.Close()
     End Sub
 
-    Private Sub BtnClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnCancel.Click
+    Private Sub BtnCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnCancel.Click
         DialogResult = Windows.Forms.DialogResult.Cancel
         Me.Close()
     End Sub
