@@ -34,7 +34,7 @@ Public Class ClsEncoding
     ''' </summary>
     Public Function GetEncodingDisplayName(Optional ByVal codePage As Integer = Nothing) As String
 
-        Dim Encoding As Encoding = System.Text.Encoding.GetEncoding(0)
+        Dim defaultEncoding As Encoding = System.Text.Encoding.GetEncoding(0)
         Dim enc As EncodingInfo
         Dim encDisplayName As String = "Unknown"
 
@@ -43,7 +43,7 @@ Public Class ClsEncoding
             If enc.CodePage = codePage Then
                 encDisplayName = enc.DisplayName
             ElseIf codePage = Nothing Then
-                encDisplayName = "Default - " & Encoding.EncodingName
+                encDisplayName = "Default - " & defaultEncoding.EncodingName
             End If
         Next
 

@@ -14,10 +14,10 @@ Public Class FrmEncoders
             .Columns.Add("Display Name", 300, HorizontalAlignment.Left)
         End With
 
-        Dim Encoder As Encoding = System.Text.Encoding.GetEncoding(0)
+        Dim defaultEncoding As Encoding = System.Text.Encoding.GetEncoding(0)
 
         ' Row 0 stands for the system default and is listed first; selecting it saves 0.
-        Call PopulateListView(0, "Default", Encoder.CodePage & " - " & Encoder.EncodingName)
+        Call PopulateListView(0, "Default", defaultEncoding.CodePage & " - " & defaultEncoding.EncodingName)
 
         Dim enc As EncodingInfo
         Dim encs() As EncodingInfo = System.Text.Encoding.GetEncodings()
